@@ -300,7 +300,7 @@ Public Class clsGlobalData
         Dim doc As New Xml.XmlDocument()
         ' With no resolver, loading does not fetch external DTDs or entities.
         doc.XmlResolver = Nothing
-        doc.Load("smsmob.xml")
+        doc.Load("pmsSMSQue.xml")
 
         Dim root As Xml.XmlElement = doc.DocumentElement
         Dim elem As Xml.XmlElement = doc.CreateElement("SMSMOB")
@@ -311,7 +311,7 @@ Public Class clsGlobalData
 
         ' Each call adds one SMSMOB element to the root, and Save rewrites the whole file.
         root.AppendChild(elem)
-        doc.Save("smsmob.xml")
+        doc.Save("pmsSMSQue.xml")
 
     End Sub
 #End Region

@@ -10,7 +10,7 @@ Module common
     ''' The loaders add ".mdb", giving StartupPath\pms4.mdb. File11 has no folder, so pms3.mdb
     ''' resolves against the current directory.
     ''' </summary>
-    Public File As String = WArea & "\pms4"
+    Private File As String = WArea & "\pms4"
     Private D_Pwd As String = "YOUR_DB_PASSWORD"
     Public File11 As String = "pms3"
 

@@ -40,6 +40,9 @@ Public Class pmsService
         End If
         Return RemSMS.ToString
     End Function
+    Public Function asRTFToHTML(ByVal asRTF As String) As String
+        Return RtfPipe.Rtf.ToHtml(asRTF)
+    End Function
     Public Function asGetConnectionString() As String
         Return asConnectionSTr
     End Function

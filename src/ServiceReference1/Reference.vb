@@ -54,4 +54,16 @@ Namespace ServiceReference1
             Me.asUploadFileOnServerResult = asUploadFileOnServerResult
         End Sub
     End Class
+    
+    Partial Public Class asUploadFileOnPMSCLOUDRequest
+    End Class
+    
+    Partial Public Class asUploadFileOnPMSCLOUDResponse
+    End Class
+    
+    Partial Public Class asUploadPartialFileOnPMSCLOUDRequest
+    End Class
+    
+    Partial Public Class asUploadPartialFileOnPMSCLOUDResponse
+    End Class
 End Namespace

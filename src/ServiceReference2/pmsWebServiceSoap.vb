@@ -1,3 +1,5 @@
+Imports pmsUtility4.ServiceReference1
+
 Namespace ServiceReference2
     
     ''' <summary>

@@ -151,4 +151,24 @@ Namespace pmsTestWebService
         End Function
     End Class
     
+    Public Delegate Sub AS_GetProductListCompletedEventHandler(ByVal sender As Object, ByVal e As AS_GetProductListCompletedEventArgs)
+    
+    Public Delegate Sub asGetConnectionSTringAccordingToLicNoCompletedEventHandler(ByVal sender As Object, ByVal e As asGetConnectionSTringAccordingToLicNoCompletedEventArgs)
+    
+    Public Class AS_GetProductListCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+        End Sub
+    End Class
+    
+    Public Class asGetConnectionSTringAccordingToLicNoCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+        End Sub
+    End Class
+    
 End Namespace
