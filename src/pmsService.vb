@@ -34,6 +34,12 @@ Public Class pmsService
             Dim strR As String = ""
             strR = clsGlobalData.as_GetValue(sSQL, asConObj)
             asfrm.lblClientURL.Text = strR
+            asfrm.lblPartyCode.Text = LicNo
+            asfrm.lblFromMail.Text = clsGlobalData.as_GetValue("Select frommail from mailsms", asConObj)
+            asfrm.lblMailPassword.Text = clsGlobalData.as_GetValue("Select mailpassword from mailsms", asConObj)
+            asfrm.lblSMTPServer.Text = clsGlobalData.as_GetValue("Select smtpserver from mailsms", asConObj)
+            asfrm.lblSMTPPortNo.Text = clsGlobalData.as_GetValue("Select smtpportno from mailsms", asConObj)
+            asfrm.lblSSL.Text = clsGlobalData.as_GetValue("Select ssl from mailsms", asConObj)
             asConObj.Close()
             asfrm.ShowInTaskbar = False
             asfrm.Show()
@@ -196,14 +202,13 @@ Public Class pmsService
                     Dim strTp As String = ""
 
                     ' The first matching test wins, and a name with none of the markers gets an
-                    ' empty Type. Reordering these tests changes the Type of names holding more
-                    ' than one marker, such as IEMAIL, which also contains MAIL.
+                    ' empty Type. IEMAIL also contains MAIL, so it is tested first.
                     If asFileInfo.Name.Contains("SMS") Then
                         strTp = "SMS"
-                    ElseIf asFileInfo.Name.Contains("MAIL") Then
-                        strTp = "MAIL"
                     ElseIf asFileInfo.Name.Contains("IEMAIL") Then
                         strTp = "IEMAIL"
+                    ElseIf asFileInfo.Name.Contains("MAIL") Then
+                        strTp = "MAIL"
                     ElseIf asFileInfo.Name.Contains("PROM") Then
                         strTp = "PROM"
                     End If
@@ -625,9 +630,6 @@ Public Class pmsService
                         Dim strSub As String = cN.ChildNodes(3).InnerText
                         Dim strMat As String = cN.ChildNodes(4).InnerText
                         Dim stAtt As String = cN.ChildNodes(5).InnerText
-                        Dim asstatus As String = cN.ChildNodes(6).InnerText
-                        Dim asOpert As String = cN.ChildNodes(7).InnerText
-                        Dim asCompe As String = cN.ChildNodes(8).InnerText
 
                         Dim ty As String = ""
                         ty = cN.Name
@@ -646,7 +648,7 @@ Public Class pmsService
                             asDR(8) = cN.ChildNodes(7).InnerText
                         Else
                             asDR(0) = nslno.ToString
-                            asDR(1) = Format(CDate(cN.ChildNodes(5).InnerText), "dd/MM/yy hh:mm:ss tt")
+                            asDR(1) = Format(Date.ParseExact(cN.ChildNodes(5).InnerText, "dd/MM/yy hh:mm:ssfff", Globalization.CultureInfo.InvariantCulture), "dd/MM/yy hh:mm:ss tt")
                             asDR(2) = cN.ChildNodes(0).InnerText
                             asDR(3) = cN.ChildNodes(1).InnerText
                             asDR(4) = cN.ChildNodes(2).InnerText
