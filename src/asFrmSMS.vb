@@ -649,6 +649,11 @@ Public Class asFrmSMS
 
     End Sub
 
+    Private Sub TransactionSMSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransactionSMSToolStripMenuItem.Click
+        Dim frm As New asFrmSMSToAdmin()
+        frm.Show()
+    End Sub
+
     Private Sub SMSSentHistoryLocalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SMSSentHistoryLocalToolStripMenuItem.Click
         Dim clsPms As New pmsService()
         Dim dt As New System.Data.DataTable()

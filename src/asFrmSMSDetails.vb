@@ -150,7 +150,7 @@ Public Class asFrmSMSDetails
         ' sheet can be left open with no message.
         On Error Resume Next
 
-        Dim StartRowRTitle As Long = 0
+        Dim StartRowRTitle As Long = StRow1
         Dim StartColumnRTitle As Long = StCol1
 
         Dim intI As Integer

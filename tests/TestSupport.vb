@@ -113,3 +113,25 @@ Module TestData
         Next
     End Sub
 End Module
+
+Module Dialogs
+    ''' <summary>
+    ''' Runs the action, answering the message box it opens with the given button; returns the
+    ''' box's caption.
+    ''' </summary>
+    Public Function Answering(ByVal answer As DialogResult, ByVal action As Action) As String
+        Dim caption As String = Nothing
+        Dim timer As New Timer() With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                                   If box Is Nothing Then Return
+                                   timer.Stop()
+                                   caption = box.Text
+                                   box.DialogResult = answer
+                               End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return caption
+    End Function
+End Module
