@@ -15,8 +15,11 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub InternetCheckAnswersFalseWhereTheSiteIsOutOfReach()
-        Assert.False(asMdlUtilities.asCheckInternetConnection())
+    Public Sub Form1Button3ShowsFalseThenTheWarningWhereTheSiteIsOutOfReach()
+        Dim frm As New Form1()
+        frm.Show()
+        Assert.Equal({"False", "No internet connection found!"}, Answering(DialogResult.OK, Sub() frm.Button3.PerformClick()))
+        frm.Close()
     End Sub
 
     ''' <summary>

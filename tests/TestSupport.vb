@@ -54,9 +54,14 @@ Public Class Servers
         Throw New TimeoutException(file & " " & args & " did not start")
     End Function
 
+    ''' <summary>
+    ''' The tray icons left by the tests are disposed here, while the X connection is open: Mono's
+    ''' NotifyIcon finalizer fails once it has closed, at the end of the process.
+    ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         StopWeb()
         smtp.Kill()
+        ResetRunFolder()
     End Sub
 End Class
 
@@ -98,10 +103,11 @@ Module TestData
 
     ''' <summary>
     ''' Clears the queue, history, export and stand-in state left by an earlier test, and closes
-    ''' its forms.
+    ''' its forms and the tray's icon.
     ''' </summary>
     Public Sub ResetRunFolder()
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf frm Is asFrmSMS Then CType(GetType(asFrmSMS).GetField("ni1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), NotifyIcon).Dispose()
             frm.Dispose()
         Next
         For Each sub1 As String In {"wsdata", "operation/SMSMAIL", "operation/SMSMailHistory"}
@@ -116,22 +122,21 @@ End Module
 
 Module Dialogs
     ''' <summary>
-    ''' Runs the action, answering the message box it opens with the given button; returns the
-    ''' box's caption.
+    ''' Runs the action, answering each message box it opens with the given button; returns the
+    ''' boxes' texts, read from Mono's message box form.
     ''' </summary>
-    Public Function Answering(ByVal answer As DialogResult, ByVal action As Action) As String
-        Dim caption As String = Nothing
+    Public Function Answering(ByVal answer As DialogResult, ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
         Dim timer As New Timer() With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None)
                                    If box Is Nothing Then Return
-                                   timer.Stop()
-                                   caption = box.Text
+                                   texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
                                    box.DialogResult = answer
                                End Sub
         timer.Start()
         action()
         timer.Dispose()
-        Return caption
+        Return texts
     End Function
 End Module

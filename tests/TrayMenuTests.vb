@@ -46,7 +46,7 @@ Public Class TrayMenuTests
     <Fact>
     Public Sub CloseAsksAndEndsTheRunOnlyOnYes()
         Dim tray As asFrmSMS = TrayTests.StartTray("")
-        Assert.Equal("Close PMS SMS Service", Answering(DialogResult.No, Sub() tray.CloseToolStripMenuItem.PerformClick()))
+        Assert.StartsWith("Are you sure to exit PMS SMS Service Tool?", Answering(DialogResult.No, Sub() tray.CloseToolStripMenuItem.PerformClick()).Single())
         Assert.True(tray.Timer1.Enabled)
         Assert.False(tray.IsDisposed)
         Answering(DialogResult.Yes, Sub() tray.CloseToolStripMenuItem.PerformClick())
