@@ -27,6 +27,9 @@ Public Class MailTests
     <Fact>
     Public Sub HistoryRollsOverToTheNextFilePast256KB()
         Dim service As New pmsService()
+        File.Delete(Path.Combine(Dir, "xmlMailSMSHistory.xml"))
+        service.asCreateXMLFileForSMSMailHistory()
+        Assert.Equal("PMSSMS", XDocument.Load(Path.Combine(Dir, "xmlMailSMSHistory.xml")).Root.Name.LocalName)
         Dim first As String = service.asGetCurrentSMSMailHistoryFile()
         Assert.EndsWith("xmlMailSMSHistory_1.xml", first)
         File.WriteAllText(first, "<PMSSMS>" & New String(" "c, 256 * 1024 + 600) & "</PMSSMS>")

@@ -17,7 +17,9 @@ Public Class WebServiceTests
     <Fact>
     Public Sub AuthenticationGivesTheBalanceOfTheCompanyRegistration()
         SetServiceState("R100.balance", "7")
-        Assert.Equal(7, LoadedService("R100").asGetSMSAuthentication())
+        Dim service As pmsService = LoadedService("R100")
+        Assert.Equal(conStr, service.asGetConnectionString())
+        Assert.Equal(7, service.asGetSMSAuthentication())
     End Sub
 
     <Fact>
