@@ -28,10 +28,7 @@ Namespace Excel
             End Set
         End Property
 
-        Public Property Visible As Boolean
-            Get
-                Return False
-            End Get
+        Public WriteOnly Property Visible As Boolean
             Set(ByVal value As Boolean)
                 If Not value Then Return
                 Dim lastRow As Integer = 0
