@@ -2,6 +2,9 @@ Imports System.IO
 Imports System.Windows.Forms
 
 Module GlobalErrorHandler
+    ' Set while an exception is logged: an exception thrown by the logging itself raises the
+    ' event again on this thread, and is not logged.
+    <ThreadStatic> Private isLogging As Boolean
 
     Public Sub InitGlobalErrorHandler()
         Dim baseDir As String = AppDomain.CurrentDomain.BaseDirectory
@@ -18,6 +21,8 @@ Module GlobalErrorHandler
     End Sub
 
     Private Sub LogException(sender As Object, e As System.Runtime.ExceptionServices.FirstChanceExceptionEventArgs)
+        If isLogging Then Exit Sub
+        isLogging = True
 
         Dim baseDir As String = AppDomain.CurrentDomain.BaseDirectory
         Dim logPath As String = Path.Combine(baseDir, "ErrorLog.txt")
@@ -55,6 +60,7 @@ Module GlobalErrorHandler
         Catch ex As Exception
 
         End Try
+        isLogging = False
 
     End Sub
 End Module

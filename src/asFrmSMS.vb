@@ -52,8 +52,8 @@ Public Class asFrmSMS
             ' Turns off the "Expect: 100-continue" header for the web-service POSTs that follow.
             System.Net.ServicePointManager.Expect100Continue = False
             ' Mail sending is enabled only when the check with code 5 returns exactly "OK", and
-            ' IEMAIL only when code 6 does. If anything throws, the rest of the load is skipped,
-            ' both flags stay False, and Timer1 may never start.
+            ' IEMAIL only when code 6 does. If anything throws, the rest of the load is skipped and
+            ' both flags stay False, but Timer1 is still started.
             strx_m = asObj.asWSCheckServices(5, lblPartyCode.Text, Format(Now.Date, "dd/MM/yyyy"), True)
             If strx_m = "OK" Then
                 asIsMailActivated = True
@@ -67,7 +67,7 @@ Public Class asFrmSMS
             Timer3.Stop()
             Timer1.Start()
         Catch ex As Exception
-
+            Timer1.Start()
         End Try
 
     End Sub
@@ -131,6 +131,7 @@ Public Class asFrmSMS
         End If
     End Sub
     Private Sub asDeleteMsg()
+        If dg.CurrentRow Is Nothing Then Exit Sub
         Dim msg As String = "Are you sure to delete following msg? " & vbCrLf & vbCrLf & "Mobile No: " & dg.CurrentRow.Cells.Item(2).Value & vbCrLf & "Message  : " & dg.CurrentRow.Cells.Item(3).Value
         Dim DialogResult As Windows.Forms.DialogResult = MessageBox.Show(Me, msg, "Delete Msg", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If DialogResult = Windows.Forms.DialogResult.Yes Then

@@ -192,7 +192,7 @@ Public Class asFrmSMSDetails
                 For intI = 0 To colInclude.Count - 1
                     With target.Rows(0).Cells(colInclude(intI))
                         If .Style.BackColor.Equals(Color.Red) Then
-                            excel.cells(StRow1, StCol1) = target.Columns(intI).HeaderText
+                            excel.cells(StRow1, StCol1) = target.Columns(colInclude(intI)).HeaderText
                             excel.cells(StRow1, StCol1).Font.Bold = True
                             excel.cells(StRow1, StCol1).BorderAround(1)
                             StCol1 += 1
@@ -239,7 +239,7 @@ Public Class asFrmSMSDetails
             'export all rows to excel
 
             For intI = 0 To colInclude.Count - 1
-                excel.cells(StRow1, StCol1) = target.Columns(intI).HeaderText
+                excel.cells(StRow1, StCol1) = target.Columns(colInclude(intI)).HeaderText
                 excel.cells(StRow1, StCol1).Font.Bold = True
                 excel.cells(StRow1, StCol1).BorderAround(1)
                 StCol1 += 1

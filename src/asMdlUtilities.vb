@@ -66,8 +66,9 @@ Module asMdlUtilities
         Dim myClient As New WebClient
         Dim address As String = ""
         address = "http://www.vendor-site.example/fl/index.aspx"
+        Dim stream As System.IO.Stream = Nothing
         Try
-            Dim stream As System.IO.Stream = myClient.OpenRead(address)
+            stream = myClient.OpenRead(address)
             Dim myReader As System.IO.StreamReader = New System.IO.StreamReader(stream)
             Dim tmp As String = ""
             tmp = myReader.ReadToEnd()
@@ -77,6 +78,9 @@ Module asMdlUtilities
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            If stream IsNot Nothing Then stream.Close()
+            myClient.Dispose()
         End Try
 
     End Function

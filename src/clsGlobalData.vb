@@ -66,14 +66,16 @@ Public Class clsGlobalData
         '> SqlQuery : the sql query
         Dim sqlCMD As New OleDbCommand
         sqlCMD = New OleDbCommand(SqlQuery, con)
-        sqlCMD.ExecuteNonQuery()
-        sqlCMD.Dispose()
-        ' By default the connection stays open so several statements can share it. An exception
-        ' from ExecuteNonQuery propagates before this point, so the connection is not closed in
-        ' that case.
-        If CloseConnection Then
-            If con.State = ConnectionState.Open Then con.Close()
-        End If
+        Try
+            sqlCMD.ExecuteNonQuery()
+        Finally
+            sqlCMD.Dispose()
+            ' By default the connection stays open so several statements can share it. It is
+            ' closed on request even when ExecuteNonQuery throws.
+            If CloseConnection Then
+                If con.State = ConnectionState.Open Then con.Close()
+            End If
+        End Try
     End Sub
     ''' <summary>
     ''' obj is late-bound and must expose DataSource, Items, DisplayMember and ValueMember, as
@@ -100,8 +102,11 @@ Public Class clsGlobalData
             obj.DisplayMember = DT.Columns(0).ColumnName
             obj.ValueMember = DT.Columns(0).ColumnName
         End If
+        ' A bound list takes no Items.Insert, so the first entry is a row put first in the table.
         If AddZeroIndex Then
-            obj.Items.Insert(0, IndexZeroText)
+            Dim DR As DataRow = DT.NewRow
+            DR(If(DT.Columns.Count = 2, 1, 0)) = IndexZeroText
+            DT.Rows.InsertAt(DR, 0)
         End If
     End Sub
     ''' <summary>
@@ -110,16 +115,15 @@ Public Class clsGlobalData
     ''' </summary>
     Public Shared Function as_CheckTextProperForDateType(ByVal TextToCheck As String) As String
         If TextToCheck <> "" Then
-            ' Only the trimmed length is checked; the parts below are read by position from the
-            ' untrimmed text.
+            ' The parts below are read by position from the trimmed text.
+            TextToCheck = Trim(TextToCheck)
             If Trim(TextToCheck).Length <> 10 Then
                 Return "Date length must be 10 in DD/MM/YYYY format!"
             End If
             Dim sDay, sMonth As Integer, sYear As Integer
-            ' CInt throws on a non-numeric day or month, such as "ab/01/2020", instead of
-            ' returning a message.
-            sDay = CInt(Mid(TextToCheck, 1, 2))
-            sMonth = CInt(Mid(TextToCheck, 4, 2))
+            ' A non-numeric day or month, such as "ab/01/2020", counts as 0 and gets the range message.
+            sDay = If(IsNumeric(Mid(TextToCheck, 1, 2)), CInt(Mid(TextToCheck, 1, 2)), 0)
+            sMonth = If(IsNumeric(Mid(TextToCheck, 4, 2)), CInt(Mid(TextToCheck, 4, 2)), 0)
             sYear = Val(Mid(TextToCheck, 7, 4))
             If Val(sDay) > 31 Or Val(sDay) < 1 Then
                 Return "Date Range should be in between 1 and 31!"
@@ -154,6 +158,7 @@ Public Class clsGlobalData
     ''' </summary>
     Public Shared Function as_ConvertTextToDate(ByVal TextToConvert As String, Optional ByVal FinYearField As String = "") As Date
         Dim RetDt As Date
+        TextToConvert = TextToConvert.Trim
         If TextToConvert.Trim <> "/  /" Then
             RetDt = Right(TextToConvert, 4) & "-" & Mid(TextToConvert, 4, 2) & "-" & Left(TextToConvert, 2)
         Else
@@ -161,9 +166,14 @@ Public Class clsGlobalData
                 Dim con As New OleDbConnection
                 con = asOpenDB()
                 Dim CompanyDate As Date = Nothing
-                ' This lookup opens and closes its own connection to the default database.
-                RetDt = as_GetValue("select " & FinYearField & " from [company]", con)
-                asCloseDB(con)
+                ' This lookup opens and closes its own connection to the default database. A null
+                ' field leaves the default Date.
+                Try
+                    Dim FinYear As Object = as_GetValue("select " & FinYearField & " from [company]", con)
+                    If Not IsDBNull(FinYear) Then RetDt = FinYear
+                Finally
+                    asCloseDB(con)
+                End Try
             End If
         End If
         Return RetDt

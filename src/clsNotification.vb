@@ -18,7 +18,9 @@ Public Class clsNotification
 
     Public Sub showSMSNotification(ByVal msg As String)
         NI.Visible = True
-        ' The icon is loaded from StartupPath on every call, and a missing file throws.
+        ' The icon is loaded from StartupPath on every call, and a missing file throws. The one
+        ' loaded before is released.
+        If NI.Icon IsNot Nothing Then NI.Icon.Dispose()
         NI.Icon = New System.Drawing.Icon(Application.StartupPath & "\" & "FACE05.ICO")
         NI.ShowBalloonTip(1000, "PMS SMS", msg, ToolTipIcon.Info)
     End Sub

@@ -44,8 +44,7 @@ Module common
     End Sub
     Public Sub MainLoad()
 
-        ' With Resume Next, any failure leaves G_Con unopened and no error reaches the caller.
-        On Error Resume Next
+        ' A failure, such as a missing file or a wrong password, throws to the caller.
         ADOStrConnOle = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _
                   File & ".mdb;Persist Security Info=False;Jet OLEDB:Database Password=" & D_Pwd
 
@@ -63,8 +62,7 @@ Module common
     Public G_OleConn1 As New OleDbConnection
     Public Sub JK_LoadMain()
 
-        ' Each open is still attempted after an earlier one fails, and no failure is reported.
-        On Error Resume Next
+        ' The first open that fails throws to the caller.
 
         ConOldbString = "Provider=Microsoft.Jet.Oledb.4.0; Ole DB Services=-4; Data Source=" & File11 _
            & ".mdb; Persist Security Info=False;Jet OLEDB:Database Password=" & D_Pwd
@@ -77,8 +75,7 @@ Module common
         G_Con1.Open(ConAdodbString)
 
 
-        ' fileExt must hold a path without ".mdb" before this runs. Otherwise the open fails
-        ' silently.
+        ' fileExt must hold a path without ".mdb" before this runs. Otherwise the open fails.
         ConOldbStringExt = "Provider=Microsoft.Jet.Oledb.4.0; Ole DB Services=-4; Data Source=" & fileExt _
           & ".mdb; Persist Security Info=False;Jet OLEDB:Database Password=" & D_Pwd
 
@@ -131,9 +128,9 @@ Module common
         Dim selQry As String = ""
         Dim QrySelect As New OleDbCommand
         If kcode = "Up" Then
-            selQry = "Select top 1 " & ValueField & " from " & TableName & " where val(" & ValueField & ")>" & Val(Value) & " order by " & ValueField & " asc"
+            selQry = "Select top 1 " & ValueField & " from " & TableName & " where val(" & ValueField & ")>" & Val(Value) & " order by val(" & ValueField & ") asc"
         Else
-            selQry = "Select top 1 " & ValueField & " from " & TableName & " where val(" & ValueField & ")<" & Val(Value) & " order by " & ValueField & " desc"
+            selQry = "Select top 1 " & ValueField & " from " & TableName & " where val(" & ValueField & ")<" & Val(Value) & " order by val(" & ValueField & ") desc"
         End If
 
         QrySelect = New OleDbCommand(selQry, connectionName)
@@ -165,10 +162,9 @@ Module common
     End Function
     ''' <summary>
     ''' True when a row's trimmed P_RName equals the trimmed value, with single quotes doubled. The
-    ''' keyset cursor makes RecordCount an actual count. Any error leaves the result False.
+    ''' keyset cursor makes RecordCount an actual count. An error throws to the caller.
     ''' </summary>
     Public Function JK_FindDplRecord(ByVal P_RName As String, ByVal P_Tbl As String, ByVal P_Rvalue As String, ByVal P_Cnn1 As ADODB.Connection) As Boolean
-        On Error Resume Next
         Dim RetDpl As Boolean = False
         Dim rsFindDpl1 As New ADODB.Recordset
 

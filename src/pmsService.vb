@@ -2,6 +2,7 @@ Imports System.IO
 Imports System.Data.OleDb
 Imports System.Xml
 Imports System.Xml.XPath
+Imports System.Security
 Public Class pmsService
     Dim NI As New NotifyIcon
     Dim asConnectionSTr As String = ""
@@ -149,9 +150,9 @@ Public Class pmsService
         asXML.Load(asFileName)
         Dim asXE As XmlElement = asXML.CreateElement("SMS")
         Dim strXNE As String
-        ' Values are spliced in as raw markup through InnerXml. Text containing "<" or "&" changes
-        ' the structure or raises XmlException, so callers must pass valid XML content.
-        strXNE = "<MobileNo>" & asMobileNo & "</MobileNo><SMSText>" & asSMSText & _
+        ' Values are escaped before they are spliced in through InnerXml, so text holding "<" or
+        ' "&" is kept as text.
+        strXNE = "<MobileNo>" & SecurityElement.Escape(asMobileNo) & "</MobileNo><SMSText>" & SecurityElement.Escape(asSMSText) & _
             "</SMSText><Status>0</Status><DateTime>" & Format(Now, "ddMMyyhhmmssfff") & "</DateTime>"
         asXE.InnerXml = strXNE
         asXML.DocumentElement.AppendChild(asXE)
@@ -280,9 +281,12 @@ Public Class pmsService
         Return False
     End Function
     Public Sub asShowNotification(ByVal msg As String)
-        NI.Dispose()
         NI.Visible = False
-        NI = Nothing
+        NI.Dispose()
+        NI = New NotifyIcon
+        NI.Icon = New System.Drawing.Icon(System.Windows.Forms.Application.StartupPath & "\" & "FACE05.ICO")
+        NI.Visible = True
+        NI.ShowBalloonTip(1000, "PMS SMS", msg, ToolTipIcon.Info)
     End Sub 'ShowNotification
     Public Sub asCallSMSDetails(ByVal PartyId As String, ByVal PartyName As String)
 
@@ -455,9 +459,8 @@ Public Class pmsService
             Dim asFilesize As Integer = CInt(asFIl.Length / 1024)
             If asFilesize > 256 Then
                 ' Val reads the leading digits after the last underscore and stops at ".xml", so
-                ' "xmlMailSMSHistory_3.xml" gives 3. asMx keeps the number of the last full file
-                ' enumerated, not the largest one.
-                asMx = CInt(Val(asFIl.Name.Substring(asFIl.Name.LastIndexOf("_") + 1)))
+                ' "xmlMailSMSHistory_3.xml" gives 3. asMx keeps the largest number of a full file.
+                asMx = Math.Max(asMx, CInt(Val(asFIl.Name.Substring(asFIl.Name.LastIndexOf("_") + 1))))
             End If
         Next
         ' With no full file, writes go to _1. Otherwise they go one past the last full file, so a
@@ -498,11 +501,11 @@ Public Class pmsService
         Dim strXNE As String
         ' The child order (MobileNo, SMSText, status, operator, computer, DateTime) is read by
         ' position when the history is shown. DateTime is index 5.
-        strXNE = "<MobileNo>" & asMobileNo & _
-            "</MobileNo><SMSText>" & asSMSText & _
-            "</SMSText><asSendStatus>" & asSendStatus & _
-            "</asSendStatus><asOperatorName>" & asOperatorName & _
-            "</asOperatorName><asComputerName>" & asCompName & _
+        strXNE = "<MobileNo>" & SecurityElement.Escape(asMobileNo) & _
+            "</MobileNo><SMSText>" & SecurityElement.Escape(asSMSText) & _
+            "</SMSText><asSendStatus>" & SecurityElement.Escape(asSendStatus) & _
+            "</asSendStatus><asOperatorName>" & SecurityElement.Escape(asOperatorName) & _
+            "</asOperatorName><asComputerName>" & SecurityElement.Escape(asCompName) & _
             "</asComputerName>" & _
             "<DateTime>" & Format(Now, "dd/MM/yy hh:mm:ssfff") & _
             "</DateTime>"
@@ -524,11 +527,11 @@ Public Class pmsService
             Dim strXNE As String
             ' The MAIL child order is read by position in asReadXMLFileForHistory: 0 to, 1
             ' subject, 2 matter, 3 footer, 4 att, 5 status, 6 operator, 7 computer, 8 DateTime.
-            strXNE = "<asEmailTo>" & asEmailTo & "</asEmailTo><asSubject>" & asSubject & _
-                "</asSubject><asMatter>" & asMatter & "</asMatter><asFooter>" & asFooter & _
-                "</asFooter><asAtt>" & asWithAtt & "</asAtt><asSendStatus>" & asSendStatus & _
-            "</asSendStatus><asOperatorName>" & asOperatorName & _
-            "</asOperatorName><asComputerName>" & asCompName & _
+            strXNE = "<asEmailTo>" & SecurityElement.Escape(asEmailTo) & "</asEmailTo><asSubject>" & SecurityElement.Escape(asSubject) & _
+                "</asSubject><asMatter>" & SecurityElement.Escape(asMatter) & "</asMatter><asFooter>" & SecurityElement.Escape(asFooter) & _
+                "</asFooter><asAtt>" & SecurityElement.Escape(asWithAtt) & "</asAtt><asSendStatus>" & SecurityElement.Escape(asSendStatus) & _
+            "</asSendStatus><asOperatorName>" & SecurityElement.Escape(asOperatorName) & _
+            "</asOperatorName><asComputerName>" & SecurityElement.Escape(asCompName) & _
             "</asComputerName>" & _
                  "<DateTime>" & Format(Now, "dd/MM/yy hh:mm:ssfff") & "</DateTime>"
             asXE.InnerXml = strXNE
@@ -552,11 +555,11 @@ Public Class pmsService
         asXML.Load(asFileName)
         Dim asXE As XmlElement = asXML.CreateElement("MAIL")
         Dim strXNE As String
-        strXNE = "<asEmailTo>" & asEmailTo & "</asEmailTo><asSubject>" & asSubject & _
-            "</asSubject><asMatter>" & asMatter & "</asMatter><asFooter>" & asFooter & _
-            "</asFooter><asAtt>" & asWithAtt & "</asAtt><asSendStatus>" & asSendStatus & _
-            "</asSendStatus><asOperatorName>" & asOperatorName & _
-            "</asOperatorName><asComputerName>" & asCompName & _
+        strXNE = "<asEmailTo>" & SecurityElement.Escape(asEmailTo) & "</asEmailTo><asSubject>" & SecurityElement.Escape(asSubject) & _
+            "</asSubject><asMatter>" & SecurityElement.Escape(asMatter) & "</asMatter><asFooter>" & SecurityElement.Escape(asFooter) & _
+            "</asFooter><asAtt>" & SecurityElement.Escape(asWithAtt) & "</asAtt><asSendStatus>" & SecurityElement.Escape(asSendStatus) & _
+            "</asSendStatus><asOperatorName>" & SecurityElement.Escape(asOperatorName) & _
+            "</asOperatorName><asComputerName>" & SecurityElement.Escape(asCompName) & _
             "</asComputerName>" & _
                "<DateTime>" & Format(Now, "dd/MM/yy hh:mm:ssfff") & "</DateTime>"
         asXE.InnerXml = strXNE

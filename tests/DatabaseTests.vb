@@ -47,6 +47,8 @@ Public Class DatabaseTests
         clsGlobalData.as_AddItemInListBox_DropDown(combo, "select name from party order by code", con)
         Assert.Equal("name", combo.ValueMember)
         Assert.Equal("name", combo.DisplayMember)
+        clsGlobalData.as_AddItemInListBox_DropDown(combo, "select code, name from party order by code", con, True, "(Select)")
+        Assert.Equal({"(Select)", "First", "Second"}, combo.Items.Cast(Of Object).Select(Function(item) combo.GetItemText(item)))
         frm.Close()
     End Sub
 
@@ -70,7 +72,8 @@ Public Class DatabaseTests
         Assert.Equal("Please separate the Date with '/' (ex: dd/mm/yyyy)!", clsGlobalData.as_CheckTextProperForDateType("10-12-2024"))
         Assert.Equal("29 is not the maximum date for the month of 2[Feb], 2023", clsGlobalData.as_CheckTextProperForDateType("29/02/2023"))
         Assert.Equal("", clsGlobalData.as_CheckTextProperForDateType("29/02/2024"))
-        Assert.ThrowsAny(Of InvalidCastException)(Function() clsGlobalData.as_CheckTextProperForDateType("ab/01/2020"))
+        Assert.Equal("Date Range should be in between 1 and 31!", clsGlobalData.as_CheckTextProperForDateType("ab/01/2020"))
+        Assert.Equal("Month Range should be in between 1 and 12!", clsGlobalData.as_CheckTextProperForDateType("01/ab/2020"))
     End Sub
 
     <Fact>

@@ -36,5 +36,9 @@ Public Class MailTests
         Assert.EndsWith("xmlMailSMSHistory_2.xml", service.asGetCurrentSMSMailHistoryFile())
         service.asCreateXMLFileForSMSHistoryList("5550100123", "After roll-over", "SUCCESS", "op", "pc")
         Assert.Contains("After roll-over", File.ReadAllText(Path.Combine(Dir, "operation", "SMSMailHistory", "xmlMailSMSHistory_2.xml")))
+        service.asCreateXMLFileForSMSHistoryList("5550100124", "Tom & Jerry <3", "SUCCESS", "op", "pc")
+        service.asCreateXMLFileForMailHistoryList("one@example.com", "Q&A", "a < b", "", "NO", "SUCCESS", "op", "pc")
+        Assert.Equal({"After roll-over", "Tom & Jerry <3"}, service.asReadXMLFileForHistory(0).Rows.Cast(Of DataRow).Select(Function(r) r("SMSTEXT").ToString()))
+        Assert.Equal({"Q&A:a < b"}, service.asReadXMLFileForHistory(1).Rows.Cast(Of DataRow).Select(Function(r) r("SUBJECT") & ":" & r("MATTER")))
     End Sub
 End Class

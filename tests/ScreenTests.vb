@@ -28,6 +28,16 @@ Public Class ScreenTests
                       " 2026-12-01" & vbTab & "500" & vbTab & "Annual",
                       " 2026-12-05" & vbTab & "50" & vbTab & "Trial",
                       " 2026-12-10" & vbTab & "100" & vbTab & "Top-up"}, Sheet())
+        MarkRed(frm, 1, 2)
+        frm.Button2.PerformClick()
+        Assert.Equal({"No Of SMS" & vbTab & "Remark", "500" & vbTab & "Annual", "50" & vbTab & "Trial", "100" & vbTab & "Top-up"}, Sheet())
+    End Sub
+
+    ''' <summary>A red first-row cell marks its column for export.</summary>
+    Private Shared Sub MarkRed(ByVal frm As asFrmSMSDetails, ParamArray columns() As Integer)
+        For Each col As Integer In columns
+            frm.dg.Rows(0).Cells(col).Style.BackColor = Color.Red
+        Next
     End Sub
 
     <Fact>
@@ -40,6 +50,9 @@ Public Class ScreenTests
         Assert.Equal({"Allotment Date" & vbTab & "No Of SMS" & vbTab & "Remark",
                       "'2026-12-01" & vbTab & "500" & vbTab & "Annual",
                       "'2026-12-10" & vbTab & "100" & vbTab & "Top-up"}, Sheet())
+        MarkRed(frm, 1, 2)
+        frm.Button2.PerformClick()
+        Assert.Equal({"No Of SMS" & vbTab & "Remark", "500" & vbTab & "Annual", "100" & vbTab & "Top-up"}, Sheet())
     End Sub
 
     <Fact>
@@ -90,6 +103,10 @@ Public Class ScreenTests
         Assert.False(service.asRemoveXMLFileForSMS("000000000000000"))
         Assert.True(service.asRemoveXMLFileForSMS(stamps(0)))
         Assert.Equal({stamps(1)}, TrayTests.QueuedStamps())
+        service.asCreateXMLFileForSMSCollection("5550100125", "Tom & Jerry <3")
+        Dim doc As New XmlDocument()
+        doc.Load(Path.Combine(Dir, "xmlSMSCollection.xml"))
+        Assert.Equal("Tom & Jerry <3", doc.SelectSingleNode("/PMSSMS/SMS[MobileNo='5550100125']/SMSText").InnerText)
     End Sub
 
     <Fact>
@@ -101,7 +118,10 @@ Public Class ScreenTests
         note.NI.Dispose()
         Dim service As New pmsService()
         Assert.False(service.isSMSAppRunning("PMS SMS Utility"))
+        service.asShowNotification("first")
         service.asShowNotification("done")
+        Assert.Equal("done", TrayTests.Balloon())
+        CType(GetType(pmsService).GetField("NI", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(service), NotifyIcon).Dispose()
     End Sub
 
     <Fact>

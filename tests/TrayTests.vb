@@ -109,6 +109,19 @@ Public Class TrayTests
     End Sub
 
     <Fact>
+    Public Sub TrayPollsEvenWhenTheServiceCheckFailsAtLoad()
+        Servers.StopWeb()
+        Try
+            Call New pmsService().asLoadSMSForm(NewDatabase("pms4.mdb"), "")
+            Dim tray As asFrmSMS = Application.OpenForms.OfType(Of asFrmSMS).Single()
+            Assert.True(tray.Timer1.Enabled)
+            tray.Timer1.Stop()
+        Finally
+            Servers.StartWeb()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MailIsSkippedWhileNotActivated()
         Dim tray As asFrmSMS = StartTray("")
         Dim mail As String = Queue("MAIL", "customer@example.com", "Not activated 9")
