@@ -1,17 +1,17 @@
 Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim l_dsTaxReturn As pmsService = New pmsService
-        ' Shows the raw True or False first; the warning below appears only when no connection is
-        ' found.
-        Me.TextBox2.Text = l_dsTaxReturn.asRTFToHTML(Me.TextBox1.Text)
+        Dim l_pmsService As pmsService = New pmsService
+        Me.TextBox2.Text = l_pmsService.asRTFToHTML(Me.TextBox1.Text)
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim x As Boolean = asMdlUtilities.asCheckInternetConnection()
+        Dim isConnected As Boolean = asMdlUtilities.asCheckInternetConnection()
 
-        MsgBox(x)
-        If x = False Then
+        ' Shows the raw True or False first; the warning below appears only when no connection is
+        ' found.
+        MsgBox(isConnected)
+        If isConnected = False Then
             MsgBox("No internet connection found!")
             Return
         End If

@@ -9,11 +9,11 @@ Module GlobalErrorHandler
     Public Sub InitGlobalErrorHandler()
         Dim baseDir As String = AppDomain.CurrentDomain.BaseDirectory
 
-        Dim exists1 As Boolean = File.Exists(Path.Combine(baseDir, "ErrorLogA.txt"))
-        Dim exists2 As Boolean = File.Exists(Path.Combine(baseDir, "ErrorLogM.txt"))
+        Dim errorLogAExists As Boolean = File.Exists(Path.Combine(baseDir, "ErrorLogA.txt"))
+        Dim errorLogMExists As Boolean = File.Exists(Path.Combine(baseDir, "ErrorLogM.txt"))
 
         ' The handler is attached only if a marker file exists at startup.
-        If exists1 OrElse exists2 Then
+        If errorLogAExists OrElse errorLogMExists Then
             ' FirstChanceException fires for every thrown exception, even ones later caught, so
             ' this logs far more than crashes.
             AddHandler AppDomain.CurrentDomain.FirstChanceException, AddressOf LogException
@@ -45,12 +45,12 @@ Module GlobalErrorHandler
         """stackTrace"":""" & stackTrace.Replace(vbCrLf, " ").Replace("""", "'") & """" & vbCrLf &
         "}" & vbCrLf
 
-        Dim isDiaplayEXception As Boolean = False
+        Dim isDisplayException As Boolean = False
         If File.Exists(Path.Combine(Application.StartupPath, "ErrorLogM.txt")) Then
-            isDiaplayEXception = True
+            isDisplayException = True
         End If
 
-        If isDiaplayEXception Then
+        If isDisplayException Then
             MessageBox.Show(logEntry)
         End If
 

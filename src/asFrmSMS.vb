@@ -30,7 +30,7 @@ Public Class asFrmSMS
             End If
         End If
     End Sub
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub asFrmSMS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Both full-notification toggles start off here, even though the designer creates the
             ' menu items checked.

@@ -277,7 +277,7 @@ Public Class asFrmSMSDetails
         On Error Resume Next
         Me.Close()
     End Sub
-    Private Sub asShowLoacalInfo()
+    Private Sub asShowLocalInfo()
         Dim ds As New DataTable
         dg.DataSource = Nothing
         dg.Rows.Clear()

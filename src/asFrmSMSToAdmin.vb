@@ -8,18 +8,18 @@ Public Class asFrmSMSToAdmin
     Public Sub asSetValue(ByVal mnu As ToolStripItem)
         Dim st As Integer = 0
         Dim str As String = ""
-        Dim getbetween As String = ""
-        Dim getbetween2 As String = ""
+        Dim textAfter As String = ""
+        Dim textBefore As String = ""
         ' The placeholder is taken from the menu item's Text, so changing a menu caption changes
         ' the token written into templates.
         str = "<" & mnu.Text & ">"
         ' SelectionStart lies between 0 and Text.Length, so both Substring calls below stay in
         ' range, including on an empty box.
         st = txtAdminTemplateSetting.SelectionStart
-        getbetween = txtAdminTemplateSetting.Text.Substring(st)
-        getbetween2 = txtAdminTemplateSetting.Text.Substring(0, st)
+        textAfter = txtAdminTemplateSetting.Text.Substring(st)
+        textBefore = txtAdminTemplateSetting.Text.Substring(0, st)
         Dim ch As String = ""
-        ch = getbetween2 + str + getbetween
+        ch = textBefore + str + textAfter
         txtAdminTemplateSetting.Text = ch
         ' Assigning Text moves the caret, so the selection is set again after the assignment.
         ' Len(str) includes both brackets.

@@ -24,7 +24,7 @@ Public Class asFrmSkin
         p2 = e.Location
     End Sub
 
-    Private Sub asPMSMousrMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel3.MouseMove, Panel4.MouseMove, Panel5.MouseMove, _
+    Private Sub asPMSMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel3.MouseMove, Panel4.MouseMove, Panel5.MouseMove, _
         Panel6.MouseMove, Panel7.MouseMove, Panel8.MouseMove
         If bit = 1 Then
             ' e.Location is relative to the panel, which moves with the form, so the offset from

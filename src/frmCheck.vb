@@ -12,17 +12,17 @@ Public Class frmCheck
     ''' </summary>
     Dim ind As Integer = 0
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim l_pmsServie As pmsService = New pmsService()
+        Dim l_pmsService As pmsService = New pmsService()
         Dim ls_Result As String = ""
 
-        l_pmsServie.asCreateXMLFileForSMSCollection("5550100123", "Message No: " + ind.ToString())
+        l_pmsService.asCreateXMLFileForSMSCollection("5550100123", "Message No: " + ind.ToString())
         ind += 1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim l_pmsServie As pmsService = New pmsService()
+        Dim l_pmsService As pmsService = New pmsService()
         Dim l_DataTable As DataTable = New DataTable()
-        l_DataTable = l_pmsServie.asReadXMLFileForSMS()
+        l_DataTable = l_pmsService.asReadXMLFileForSMS()
 
     End Sub
 

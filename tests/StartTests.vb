@@ -29,17 +29,17 @@ Public Class StartTests
     <Fact>
     Public Sub ThrownExceptionsAreLoggedOnlyWhenErrorLogAIsPresent()
         Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
-        Dim raiseEvent1 As FieldInfo = GetType(AppDomain).GetField("FirstChanceException", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim firstChanceField As FieldInfo = GetType(AppDomain).GetField("FirstChanceException", BindingFlags.NonPublic Or BindingFlags.Instance)
         File.Delete(Path.Combine(dir, "ErrorLog.txt"))
         InitGlobalErrorHandler()
-        Assert.Null(raiseEvent1.GetValue(AppDomain.CurrentDomain))
+        Assert.Null(firstChanceField.GetValue(AppDomain.CurrentDomain))
         File.WriteAllText(Path.Combine(dir, "ErrorLogA.txt"), "")
         InitGlobalErrorHandler()
         File.Delete(Path.Combine(dir, "ErrorLogA.txt"))
         Try
             Throw New InvalidOperationException("logged ""on purpose""")
         Catch ex As InvalidOperationException
-            CType(raiseEvent1.GetValue(AppDomain.CurrentDomain), EventHandler(Of FirstChanceExceptionEventArgs))(AppDomain.CurrentDomain, New FirstChanceExceptionEventArgs(ex))
+            CType(firstChanceField.GetValue(AppDomain.CurrentDomain), EventHandler(Of FirstChanceExceptionEventArgs))(AppDomain.CurrentDomain, New FirstChanceExceptionEventArgs(ex))
         End Try
         Dim log As String = File.ReadAllText(Path.Combine(dir, "ErrorLog.txt"))
         Assert.Contains("""message"":""logged 'on purpose'"",", log)

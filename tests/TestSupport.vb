@@ -110,8 +110,8 @@ Module TestData
             If TypeOf frm Is asFrmSMS Then CType(GetType(asFrmSMS).GetField("ni1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), NotifyIcon).Dispose()
             frm.Dispose()
         Next
-        For Each sub1 As String In {"wsdata", "operation/SMSMAIL", "operation/SMSMailHistory"}
-            If Directory.Exists(Path.Combine(Dir, sub1)) Then Directory.Delete(Path.Combine(Dir, sub1), True)
+        For Each folder As String In {"wsdata", "operation/SMSMAIL", "operation/SMSMailHistory"}
+            If Directory.Exists(Path.Combine(Dir, folder)) Then Directory.Delete(Path.Combine(Dir, folder), True)
         Next
         Directory.CreateDirectory(Path.Combine(Dir, "wsdata"))
         For Each name As String In {"xmlSMSCollection.xml", "operation/SMSMAILReadList.txt", "Book1.txt"}

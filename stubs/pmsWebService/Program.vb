@@ -55,12 +55,12 @@ Module Program
         doc.Load(request)
         Dim ns As New XmlNamespaceManager(doc.NameTable)
         ns.AddNamespace("soap", SoapNs)
-        Dim call1 As XmlElement = CType(doc.SelectSingleNode("/soap:Envelope/soap:Body/*", ns), XmlElement)
+        Dim wrapper As XmlElement = CType(doc.SelectSingleNode("/soap:Envelope/soap:Body/*", ns), XmlElement)
         Dim p As New Dictionary(Of String, String)
-        For Each param As XmlNode In call1.ChildNodes
+        For Each param As XmlNode In wrapper.ChildNodes
             p(param.LocalName) = param.InnerText
         Next
-        Dim op As String = call1.LocalName
+        Dim op As String = wrapper.LocalName
         Dim result As Object
         Select Case op
             Case "asWSGetRemainingSMS"
