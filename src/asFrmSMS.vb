@@ -35,7 +35,6 @@ Public Class asFrmSMS
             ' Both full-notification toggles start off here, even though the designer creates the
             ' menu items checked.
             cbFullSMs.Checked = False
-            cbFullSMs.Checked = False
             ToolStripMenuItem2.Checked = False
             ToolStripMenuItem3.Checked = False
             ' Every other process with the same name is killed, so only one instance reads and
@@ -136,9 +135,8 @@ Public Class asFrmSMS
         Dim DialogResult As Windows.Forms.DialogResult = MessageBox.Show(Me, msg, "Delete Msg", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If DialogResult = Windows.Forms.DialogResult.Yes Then
             'Delete Message from DB
-            Dim cn As New System.Data.OleDb.OleDbConnection()
             Dim query As String = ""
-            cn = clsGlobalData.asOpenDB(Me.lblConnectionString.Text)
+            Dim cn As System.Data.OleDb.OleDbConnection = clsGlobalData.asOpenDB(Me.lblConnectionString.Text)
             Dim msgNo As Object = dg.CurrentRow.Cells.Item(0).Value
             ' Only a numeric msgno reaches the query; any other value deletes nothing, but the
             ' connection is still closed.
@@ -187,30 +185,13 @@ Public Class asFrmSMS
     Public Sub asSendSMS()
         If Me.lblVerifyGUID.Text = "" Then
         End If
-        Dim i As Integer = 0
-        Dim asSMSType As String = ""
         Dim asMobileNo As String = ""
         Dim asSMSText As String = ""
         Dim asDateTime As String = ""
         Dim asEmailTo As String = ""
 
-        Dim cn As New OleDbConnection
-        Dim Comp As String
-        Dim myComputer As New Microsoft.VisualBasic.Devices.Computer
-        Comp = myComputer.Name
-        Dim nRows As New DataTable()
+        Dim nRows As DataTable
         Dim clsPms As New pmsService()
-
-        nRows.Dispose()
-        nRows.Rows.Clear()
-        nRows = New DataTable()
-
-        Dim asFromEmail As String = Me.lblFromMail.Text
-        Dim asMailPassword As String = Me.lblMailPassword.Text
-        Dim asSMTPServer As String = Me.lblSMTPServer.Text
-        Dim asSMTPPortNo As String = Me.lblSMTPPortNo.Text
-        Dim asSSL As String = Me.lblSSL.Text
-
 
         Dim asAttPath As String = ""
         Dim asMailSubject As String = ""
@@ -218,8 +199,6 @@ Public Class asFrmSMS
         Dim asMailFooter As String = ""
 
         Dim strType As String = ""
-        nRows.Clear()
-        nRows = New DataTable()
         nRows = clsPms.asReadXMLFileForSMS()
 
 
@@ -298,7 +277,6 @@ Public Class asFrmSMS
         Dim Comp As String = ""
         Dim myComputer As New Microsoft.VisualBasic.Devices.Computer
         Comp = myComputer.Name
-        Dim clientUrlBlock As Boolean = False
 
         Dim strStatus As String = ""
         If asSMSType = "SMS" Or asSMSType = "PROM" Then
@@ -315,17 +293,13 @@ Public Class asFrmSMS
             ElseIf strStatus = "FAIL" Then
                 clsPms.asCreateXMLFileForSMSHistoryList(asMobileNo, asSMSText, "FAILED", Me.lblOperatorName.Text, Comp)
 
-                clientUrlBlock = True
                 ni1.ShowBalloonTip(1000, "SMS Service", "Message sent failed to " + asMobileNo, ToolTipIcon.Info)
             ElseIf strStatus = "INVALID" Then
-                clientUrlBlock = True
                 ni1.ShowBalloonTip(1000, "SMS Service", "Message sent failed to " + asMobileNo, ToolTipIcon.Info)
             Else
                 ' These markers are the upper-cased strings returned by asSendSMSFromInvoice;
                 ' changing either side breaks the match.
                 If strStatus.ToUpper().Contains("REMOTE NAME COULD NOT BE RESOLVED") Then
-                    clientUrlBlock = True
-                    clientUrlBlock = True
                     ni1.ShowBalloonTip(1000, "SMS Service", "No internet connection found. We Are Trying To Resolve It.", ToolTipIcon.Error)
                     Timer1.Stop()
                     Timer2.Stop()
@@ -334,8 +308,6 @@ Public Class asFrmSMS
                     Timer3.Start()
                     Exit Sub
                 ElseIf strStatus.ToUpper().Contains("WEB SERVER OUT OF MEMORY") Then
-                    clientUrlBlock = True
-                    clientUrlBlock = True
                     ni1.ShowBalloonTip(1000, "SMS Service", "Unable To Send SMS This Due To Server Problem (OOM). After Some Times, It Will Work Properply.", ToolTipIcon.Error)
                     Timer1.Stop()
                     Timer2.Stop()
@@ -357,8 +329,6 @@ Public Class asFrmSMS
                 Dim asSMTPServer As String = Me.lblSMTPServer.Text
                 Dim asSMTPPortNo As String = Me.lblSMTPPortNo.Text
                 Dim asSSL As String = Me.lblSSL.Text
-                Dim asIsSignature As String = ""
-                asIsSignature = lblSendFooter.Text
 
                 Dim mailClass As New pmsService()
                 Dim asMailSubject As String = ""
@@ -403,7 +373,6 @@ Public Class asFrmSMS
                     End If
                     ni1.ShowBalloonTip(1000, "Mail Service", str, ToolTipIcon.Info)
                 Else
-                    clientUrlBlock = True
                     Dim str As String = ""
                     If cbFullMail.Checked = True Then
                         str = "Mail sent FAILED to " + asEmailTo + vbNewLine + vbNewLine + vbNewLine + "Subject:" + vbNewLine + asMailSubject + vbNewLine + vbNewLine + "Mail:" + vbNewLine + asMailMatter
@@ -424,8 +393,6 @@ Public Class asFrmSMS
                 Dim asSMTPServer As String = Me.lblSMTPServer.Text
                 Dim asSMTPPortNo As String = Me.lblSMTPPortNo.Text
                 Dim asSSL As String = Me.lblSSL.Text
-                Dim asIsSignature As String = ""
-                asIsSignature = lblSendFooter.Text
 
                 Dim mailClass As New pmsService()
                 Dim asMailSubject As String = ""
@@ -460,7 +427,6 @@ Public Class asFrmSMS
                     End If
                     ni1.ShowBalloonTip(1000, "Mail Service: IMPORT/EXPORT", str, ToolTipIcon.Info)
                 Else
-                    clientUrlBlock = True
                     Dim str As String = ""
                     If cbFullMail.Checked = True Then
                         str = "Mail sent FAILED for IMPORT/EXPORT to " + asEmailTo + vbNewLine + vbNewLine + vbNewLine + "Subject:" + vbNewLine + asMailSubject + vbNewLine + vbNewLine + "Mail:" + vbNewLine + asMailMatter
@@ -481,7 +447,6 @@ Public Class asFrmSMS
     ''' balance is checked only when no client URL is set; with a client URL, AvlSMS is forced to 1.
     ''' </summary>
     Private Function asSendSMSFromInvoice(ByVal MobileNo As String, ByVal Msg As String, ByVal asDateTime As String, ByVal url As String, ByVal asConnectionString As String, Optional ByVal SMStype As String = "SMS") As String
-        Dim cn As New System.Data.OleDb.OleDbConnection()
         Try
             Dim asPmsObj As New com.telsavia.www.pmsWebService()
             Dim str As String = ""
@@ -516,7 +481,7 @@ Public Class asFrmSMS
             ' The queue entry keyed by asDateTime is removed after any attempt that does not
             ' throw, including "-1" and FAIL. An exception skips the removal, so the entry is
             ' picked up again on a later cycle.
-            Dim isTrue As Boolean = clsPms.asRemoveXMLFileForSMS(asDateTime)
+            clsPms.asRemoveXMLFileForSMS(asDateTime)
             Return str
         Catch ex As System.Exception
             ' Exception text is mapped onto the markers asSendSMSMail checks; anything else
@@ -657,9 +622,8 @@ Public Class asFrmSMS
 
     Private Sub SMSSentHistoryLocalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SMSSentHistoryLocalToolStripMenuItem.Click
         Dim clsPms As New pmsService()
-        Dim dt As New System.Data.DataTable()
         ' 0 is passed for the SMS view and 1 for the mail view.
-        dt = clsPms.asReadXMLFileForHistory(0)
+        Dim dt As System.Data.DataTable = clsPms.asReadXMLFileForHistory(0)
         Dim frm As New asFrmSMSDetails()
         frm.lblPartyCode.Text = Me.lblPartyCode.Text
         frm.lblPartyName.Text = Me.lblPartyName.Text
@@ -672,8 +636,7 @@ Public Class asFrmSMS
 
     Private Sub MailSentHistoryLocalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MailSentHistoryLocalToolStripMenuItem.Click
         Dim clsPms As New pmsService()
-        Dim dt As New System.Data.DataTable()
-        dt = clsPms.asReadXMLFileForHistory(1)
+        Dim dt As System.Data.DataTable = clsPms.asReadXMLFileForHistory(1)
         Dim frm As New asFrmSMSDetails()
         frm.lblPartyCode.Text = Me.lblPartyCode.Text
         frm.lblPartyName.Text = Me.lblPartyName.Text

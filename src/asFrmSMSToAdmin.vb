@@ -18,9 +18,7 @@ Public Class asFrmSMSToAdmin
         st = txtAdminTemplateSetting.SelectionStart
         textAfter = txtAdminTemplateSetting.Text.Substring(st)
         textBefore = txtAdminTemplateSetting.Text.Substring(0, st)
-        Dim ch As String = ""
-        ch = textBefore + str + textAfter
-        txtAdminTemplateSetting.Text = ch
+        txtAdminTemplateSetting.Text = textBefore + str + textAfter
         ' Assigning Text moves the caret, so the selection is set again after the assignment.
         ' Len(str) includes both brackets.
         txtAdminTemplateSetting.SelectionStart = st

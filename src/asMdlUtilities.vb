@@ -10,7 +10,7 @@ Module asMdlUtilities
     ''' </summary>
     Public Function isAppRunning1(ByVal asAppName As String) As Boolean
 
-        Dim oProcess As New Process
+        Dim oProcess As Process
         Dim colProcesses() As Process
         colProcesses = Process.GetProcesses()
         Dim pros As Integer
@@ -34,7 +34,7 @@ Module asMdlUtilities
     ''' </summary>
     Public Function isAppRunning(ByVal asAppName As String, ByVal asFormTitle As String, Optional ByVal asKillProcess As Boolean = False) As Boolean
 
-        Dim oProcess As New Process
+        Dim oProcess As Process
         Dim colProcesses() As Process
         colProcesses = Process.GetProcesses()
         Dim pros As Integer
@@ -70,8 +70,7 @@ Module asMdlUtilities
         Try
             stream = myClient.OpenRead(address)
             Dim myReader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-            Dim tmp As String = ""
-            tmp = myReader.ReadToEnd()
+            myReader.ReadToEnd()
 
             stream.Close()
             myReader.Close()

@@ -64,8 +64,7 @@ Public Class clsGlobalData
     Public Shared Sub as_RunQuery(ByVal SqlQuery As String, ByVal con As OleDbConnection, Optional ByVal CloseConnection As Boolean = False)
         '> con : Name of connection to use (This depends where do you want to read data from a database, because you can many connections)
         '> SqlQuery : the sql query
-        Dim sqlCMD As New OleDbCommand
-        sqlCMD = New OleDbCommand(SqlQuery, con)
+        Dim sqlCMD As New OleDbCommand(SqlQuery, con)
         Try
             sqlCMD.ExecuteNonQuery()
         Finally
@@ -84,11 +83,8 @@ Public Class clsGlobalData
     ''' </summary>
     Public Shared Sub as_AddItemInListBox_DropDown(ByVal obj As Object, ByVal query As String, _
                                       ByVal con As OleDbConnection, Optional ByVal AddZeroIndex As Boolean = False, Optional ByVal IndexZeroText As String = "")
-        Dim Adapter As New OleDbDataAdapter
+        Dim Adapter As New OleDbDataAdapter(query, con)
         Dim DT As New DataTable
-        Adapter = New OleDbDataAdapter(query, con)
-        DT = New DataTable
-        DT.Clear()
         Adapter.Fill(DT)
         Adapter.Dispose()
         ' DataSource is cleared first because Items cannot be cleared while the list is bound.
@@ -163,9 +159,7 @@ Public Class clsGlobalData
             RetDt = Right(TextToConvert, 4) & "-" & Mid(TextToConvert, 4, 2) & "-" & Left(TextToConvert, 2)
         Else
             If FinYearField <> "" Then
-                Dim con As New OleDbConnection
-                con = asOpenDB()
-                Dim CompanyDate As Date = Nothing
+                Dim con As OleDbConnection = asOpenDB()
                 ' This lookup opens and closes its own connection to the default database. A null
                 ' field leaves the default Date.
                 Try
@@ -186,8 +180,7 @@ Public Class clsGlobalData
         '> con : Name of connection to use (This depends where do you want to read data from a database, because you can many connections)
         '> strQuery : the sql select query
         Dim result As Object = Nothing
-        Dim sqlCMD As New OleDbCommand
-        sqlCMD = New OleDbCommand(strQuery, con)
+        Dim sqlCMD As New OleDbCommand(strQuery, con)
         result = sqlCMD.ExecuteScalar
         sqlCMD.Dispose()
         Return result
@@ -198,9 +191,8 @@ Public Class clsGlobalData
         ' [Query] : is the select sql command
         '-------------------------------------------------------
 
-        Dim Adapter As New OleDbDataAdapter
+        Dim Adapter As New OleDbDataAdapter(Query, con)
         Dim DT As New DataTable
-        Adapter = New OleDbDataAdapter(Query, con)
         Adapter.Fill(DT)
         Adapter.Dispose()
         Return DT

@@ -100,23 +100,21 @@ Module common
     ''' </summary>
     Public Function GetValue(ByVal fldname As String, ByVal TableName As String) As String
         Dim Bstr As String = ""
-        Dim qry As New OleDbCommand
         Bstr = "Select " & fldname & " from " & TableName
-        qry = New OleDbCommand(Bstr, con)
+        Dim qry As New OleDbCommand(Bstr, con)
         Return qry.ExecuteScalar
     End Function
     Public Function GetValue(ByVal fldname As String, ByVal TableName As String, ByVal condFiled As String, ByVal condValue As String) As String
         Dim Bstr As String = ""
-        Dim qry As New OleDbCommand
         Bstr = "Select " & fldname & " from " & TableName & " where " & condFiled & "=?"
-        qry = New OleDbCommand(Bstr, con)
+        Dim qry As New OleDbCommand(Bstr, con)
         ' OleDb parameters bind by position; the name "?" is not used for matching.
         qry.Parameters.AddWithValue("?", condValue)
         Return qry.ExecuteScalar
     End Function
 
-    Friend cdt1 As Date = CDate(Nothing)
-    Friend cdt2 As Date = CDate(Nothing)
+    Friend cdt1 As Date
+    Friend cdt2 As Date
 
     ''' <summary>
     ''' "Up" returns the next higher numeric value and any other kcode returns the next lower one.
@@ -126,14 +124,13 @@ Module common
     Public Function AS_PageUpDown(ByVal kcode As String, ByVal TableName As String, ByVal ValueField As String, ByVal Value As String, ByVal connectionName As OleDbConnection) As Integer
         Dim retval As Integer = 0
         Dim selQry As String = ""
-        Dim QrySelect As New OleDbCommand
         If kcode = "Up" Then
             selQry = "Select top 1 " & ValueField & " from " & TableName & " where val(" & ValueField & ")>" & Val(Value) & " order by val(" & ValueField & ") asc"
         Else
             selQry = "Select top 1 " & ValueField & " from " & TableName & " where val(" & ValueField & ")<" & Val(Value) & " order by val(" & ValueField & ") desc"
         End If
 
-        QrySelect = New OleDbCommand(selQry, connectionName)
+        Dim QrySelect As New OleDbCommand(selQry, connectionName)
         retval = IIf(IsDBNull(QrySelect.ExecuteScalar), 0, QrySelect.ExecuteScalar)
         Return retval
 
@@ -194,9 +191,8 @@ Module common
         ' [Query] : is the select sql command
         '-------------------------------------------------------
 
-        Dim Adapter As New OleDbDataAdapter
+        Dim Adapter As New OleDbDataAdapter(Query, con)
         Dim DT As New DataTable
-        Adapter = New OleDbDataAdapter(Query, con)
         Adapter.Fill(DT)
         Adapter.Dispose()
         Return DT

@@ -13,7 +13,6 @@ Public Class frmCheck
     Dim ind As Integer = 0
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim l_pmsService As pmsService = New pmsService()
-        Dim ls_Result As String = ""
 
         l_pmsService.asCreateXMLFileForSMSCollection("5550100123", "Message No: " + ind.ToString())
         ind += 1
@@ -21,8 +20,7 @@ Public Class frmCheck
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim l_pmsService As pmsService = New pmsService()
-        Dim l_DataTable As DataTable = New DataTable()
-        l_DataTable = l_pmsService.asReadXMLFileForSMS()
+        Dim l_DataTable As DataTable = l_pmsService.asReadXMLFileForSMS()
 
     End Sub
 

@@ -64,7 +64,6 @@ Public Class pmsService
             asConObj.Open()
             Dim strR As String = ""
             strR = "select regno from [company]"
-            Dim GD As New clsGlobalData
             licno = clsGlobalData.as_GetValue(strR, asConObj)
             asConObj.Close()
         End If
@@ -78,22 +77,13 @@ Public Class pmsService
     ''' Returns the web service's result text unchanged.
     ''' </summary>
     Public Function asSendSMS(asMobileNo As String, asMessageToSend As String) As String
-        Dim asResult As String = ""
-        asResult = asObj.asWSSendClientSMS(licno, asMobileNo, asMessageToSend, "")
-        Return asResult
+        Return asObj.asWSSendClientSMS(licno, asMobileNo, asMessageToSend, "")
     End Function
     Public Function isSMSAppRunning(ByVal asFormTitle As String, Optional ByVal asKillProcess As Boolean = False) As Boolean
-        Dim startedProcess As New Process
+        Dim startedProcess As Process
         Dim processes As Process() = Process.GetProcesses()
         Dim nbr As Integer
-        Dim strR As String = ""
         For Each startedProcess In processes
-            If strR = "" Then
-                strR = startedProcess.MainWindowTitle.ToUpper
-            Else
-                strR += vbNewLine + startedProcess.MainWindowTitle.ToUpper
-            End If
-
             ' Titles match case-insensitively against the trimmed argument. A blank title matches
             ' every process without a main window. With asKillProcess, the first match is killed
             ' and False is returned at once.
@@ -225,7 +215,6 @@ Public Class pmsService
                             Dim strMat As String = ""
                             Dim strFoot As String = ""
                             Dim stAtt As String = ""
-                            Dim strAddr As String = ""
                             ' Children 3 to 6 (subject, matter, footer, attachment) are optional.
                             ' ChildNodes past the end gives Nothing, so InnerText throws here and
                             ' the Catch keeps whatever was read before, leaving the rest as "".
@@ -597,8 +586,7 @@ Public Class pmsService
         Return asDtMain
     End Function
     Public Function asReadXMLFileForHistory(ByVal tp As Integer) As DataTable
-        Dim asDtMain As New DataTable()
-        asDtMain = asCreateHistoryTable(tp)
+        Dim asDtMain As DataTable = asCreateHistoryTable(tp)
         Try
             Dim asDIR As String = System.Windows.Forms.Application.StartupPath & "\Operation\SMSMailHistory"
             ' A missing folder is created and the empty table is returned.
